@@ -20,4 +20,17 @@ Public Class SettingsTests
         Assert.AreEqual(20, settings.UndoSteps)
         Assert.IsNull(settings.PageSettings)
     End Sub
+
+    <Test>
+    Public Sub SettingsChangedWhileTheProgramRunsAreSavedWhenItCloses()
+        Dim changeAndClose As EventHandler = Nothing
+        changeAndClose = Sub()
+                             RemoveHandler Application.Idle, changeAndClose
+                             My.Settings.Hotkey = "F9"
+                             Application.OpenForms(0).Close()
+                         End Sub
+        AddHandler Application.Idle, changeAndClose
+        My.Application.Run(New String() {})
+        Assert.AreEqual("F9", New My.MySettings().Hotkey)
+    End Sub
 End Class
