@@ -2,10 +2,11 @@ Imports System.Drawing
 Imports System.Windows.Forms
 Imports NUnit.Framework
 
+'The tests share the fresh store of one run (README): those that read defaults come before those that save.
 <TestFixture>
 Public Class SettingsTests
 
-    <Test>
+    <Test, Order(1)>
     Public Sub NewUsersSettingsHoldTheirDeclaredDefaults()
         Dim settings As New My.MySettings
         Assert.AreEqual(CheckState.Checked, settings.Zoom)
@@ -21,7 +22,27 @@ Public Class SettingsTests
         Assert.IsNull(settings.PageSettings)
     End Sub
 
-    <Test>
+    <Test, Order(2)>
+    Public Sub ChangedSettingsAreSavedAndReadBackTheOthersKeepTheirDefaults()
+        Dim settings As New My.MySettings
+        settings.Color = Color.Blue
+        settings.Font = New Font(FontFamily.GenericSansSerif, 12.0F)
+        settings.Update_Last = New Date(2026, 12, 15)
+        settings.Window_State = FormWindowState.Maximized
+        settings.linesize = 5
+        settings.Save()
+
+        Dim saved As New My.MySettings
+        Assert.AreEqual(Color.Blue, saved.Color)
+        Assert.AreEqual(12.0F, saved.Font.SizeInPoints)
+        Assert.IsFalse(saved.Font.Bold)
+        Assert.AreEqual(New Date(2026, 12, 15), saved.Update_Last)
+        Assert.AreEqual(FormWindowState.Maximized, saved.Window_State)
+        Assert.AreEqual(5, saved.linesize)
+        Assert.AreEqual("F10", saved.Hotkey)
+    End Sub
+
+    <Test, Order(3)>
     Public Sub SettingsChangedWhileTheProgramRunsAreSavedWhenItCloses()
         Dim changeAndClose As EventHandler = Nothing
         changeAndClose = Sub()
